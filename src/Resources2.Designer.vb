@@ -30,8 +30,8 @@ Friend Module Resources2
     End Property
     
     '''<summary>
-    '''  Invalide la propiedad CurrentUICulture du thread actuel pour toutes
-    '''  les recherches de ressources à l'aide de cette classe de ressource fortement typée.
+    '''  Reemplaza la propiedad CurrentUICulture del subproceso actual para todas las
+    '''  búsquedas de recursos mediante esta clase de recurso fuertemente tipado.
     '''</summary>
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Friend Property Culture() As Global.System.Globalization.CultureInfo
